@@ -205,7 +205,8 @@ Public Class CountdownTimer
         CloseOrNot = MsgBox("Weet je zeker dat je af wilt sluiten?", vbQuestion + vbYesNo, "Afsluiten") 'asks if the user really wants to close the countdown timer
 
         If CloseOrNot = vbYes Then  'if the user clicks yes
-            Windows.Forms.Application.Exit() 'The application will quit
+            ' The main window closes, and the application quits with it. Application.Exit here would
+            ' raise Closing again under Mono and ask once more.
         Else
             ' Cancelling keeps the window open and the countdown running.
             e.Cancel = True 'The application will prevent the user to close the timer and keep running
@@ -269,9 +270,7 @@ Public Class CountdownTimer
 
     Private Sub AfsluitenToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AfsluitenToolStripMenuItem.Click
 
-        If MsgBox("Weet je zeker dat je af wilt sluiten?", vbQuestion + vbYesNo, "Afsluiten") = vbYes Then 'asks if the user really wants to close the timer app
-            Windows.Forms.Application.Exit() 'The application will quit if the user clicks yes
-        End If
+        Me.Close() 'Closing asks if the user really wants to close the timer app, and quits if the user clicks yes
 
     End Sub
 

@@ -26,7 +26,7 @@ Public Class StartTests
         Run(Sub()
                 Main.Show()
                 Dim name As String = Nothing
-                Assert.True(During("AboutBox", AddressOf Main.InfoToolStripMenuItem.PerformClick, Sub(box) name = DirectCast(box, AboutBox).name_program.Text))
+                Assert.Equal(1, During("AboutBox", AddressOf Main.InfoToolStripMenuItem.PerformClick, Sub(box) name = DirectCast(box, AboutBox).name_program.Text))
                 Assert.Equal("Countdown Timer", name)
             End Sub)
     End Sub

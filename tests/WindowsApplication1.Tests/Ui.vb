@@ -28,17 +28,17 @@ Friend Module Ui
         Environment.SetEnvironmentVariable("XDG_CONFIG_HOME", Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())).FullName)
         Dim failure As Exception = Nothing
         Dim ui As New Threading.Thread(Sub()
-                                 Try
-                                     test()
-                                 Catch ex As Exception
-                                     failure = ex
-                                 Finally
-                                     WindowsApplication1.My.MyProject.Computer.Audio.Stop()
-                                     For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-                                         f.Dispose()
-                                     Next
-                                 End Try
-                             End Sub)
+                                           Try
+                                               test()
+                                           Catch ex As Exception
+                                               failure = ex
+                                           Finally
+                                               WindowsApplication1.My.MyProject.Computer.Audio.Stop()
+                                               For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                                   f.Dispose()
+                                               Next
+                                           End Try
+                                       End Sub)
         ui.SetApartmentState(Threading.ApartmentState.STA)
         ui.Start()
         ui.Join()
@@ -46,40 +46,44 @@ Friend Module Ui
     End Sub
 
     ''' <summary>
-    ''' Runs open, which waits in ShowDialog or MsgBox; once a window of the type named is open, runs
-    ''' inside with it and then closes it if it is still open. Returns whether the window opened.
+    ''' Runs open, which waits in ShowDialog or MsgBox; each time a window of the type named opens,
+    ''' runs inside with it, then closes it if it is still open. Returns how many opened.
     ''' </summary>
-    Friend Function During(typeName As String, open As Action, inside As Action(Of Form)) As Boolean
+    Friend Function During(typeName As String, open As Action, inside As Action(Of Form)) As Integer
         Dim failure As Exception = Nothing
-        Dim opened As Boolean = False
+        Dim opened As New List(Of Form)
         Dim watch As New Timer With {.Interval = 20}
         AddHandler watch.Tick, Sub()
-                                   Dim window = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.GetType.Name = typeName AndAlso f.Visible AndAlso f.DialogResult = DialogResult.None)
+                                   Dim window = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.GetType.Name = typeName AndAlso f.Visible AndAlso Not opened.Contains(f))
                                    If window Is Nothing Then Return
                                    watch.Stop()
-                                   opened = True
+                                   opened.Add(window)
                                    Try
                                        inside(window)
                                    Catch ex As Exception
-                                       failure = ex
+                                       If failure Is Nothing Then failure = ex
                                    End Try
                                    If window.Visible Then window.Close()
+                                   watch.Start()
                                End Sub
         watch.Start()
         open()
         watch.Dispose()
         If failure IsNot Nothing Then ExceptionDispatchInfo.Capture(failure).Throw()
-        Return opened
+        Return opened.Count
     End Function
 
-    ''' <summary>Runs open, gives the answer to the MsgBox it shows, and returns the MsgBox text (Nothing if none).</summary>
-    Friend Function MsgBoxText(answer As DialogResult, open As Action) As String
-        Dim text As String = Nothing
+    ''' <summary>
+    ''' Runs open and answers the MsgBoxes that it shows with the answers in turn, any further one
+    ''' with Cancel. Returns their texts.
+    ''' </summary>
+    Friend Function MsgBoxTexts(open As Action, ParamArray answers As DialogResult()) As List(Of String)
+        Dim texts As New List(Of String)
         During("MessageBoxForm", open, Sub(box)
-                                           text = box.GetType.GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box)
-                                           box.DialogResult = answer
+                                           texts.Add(box.GetType.GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box))
+                                           box.DialogResult = If(texts.Count <= answers.Length, answers(texts.Count - 1), DialogResult.Cancel)
                                        End Sub)
-        Return text
+        Return texts
     End Function
 
     ''' <summary>One tick of a form's timer, as the timer raises it.</summary>
