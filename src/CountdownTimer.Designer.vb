@@ -53,6 +53,7 @@ Partial Class CountdownTimer
         Me.AfsluitenToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.InstellenToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.GeluidKiezenToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.GrootSchermToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.HelpToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.InfoToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.FileSystemWatcher1 = New System.IO.FileSystemWatcher()
@@ -286,7 +287,7 @@ Partial Class CountdownTimer
         '
         'MenuStrip1
         '
-        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.TijdschemaToolStripMenuItem, Me.InstellenToolStripMenuItem, Me.HelpToolStripMenuItem})
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.TijdschemaToolStripMenuItem, Me.InstellenToolStripMenuItem, Me.GrootSchermToolStripMenuItem, Me.HelpToolStripMenuItem})
         Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip1.Name = "MenuStrip1"
         Me.MenuStrip1.Size = New System.Drawing.Size(357, 24)
@@ -335,6 +336,12 @@ Partial Class CountdownTimer
         Me.GeluidKiezenToolStripMenuItem.Name = "GeluidKiezenToolStripMenuItem"
         Me.GeluidKiezenToolStripMenuItem.Size = New System.Drawing.Size(186, 22)
         Me.GeluidKiezenToolStripMenuItem.Text = "Melodie alarm kiezen"
+        '
+        'GrootSchermToolStripMenuItem
+        '
+        Me.GrootSchermToolStripMenuItem.Name = "GrootSchermToolStripMenuItem"
+        Me.GrootSchermToolStripMenuItem.Size = New System.Drawing.Size(88, 20)
+        Me.GrootSchermToolStripMenuItem.Text = "Groot scherm"
         '
         'HelpToolStripMenuItem
         '
@@ -406,6 +413,7 @@ Partial Class CountdownTimer
     Friend WithEvents AfsluitenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents InstellenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents GeluidKiezenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GrootSchermToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents HelpToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents InfoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents NameScheme As System.Windows.Forms.Label

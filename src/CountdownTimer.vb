@@ -251,7 +251,7 @@ Public Class CountdownTimer
     End Sub
 
     'This sub will open the big screen.
-    Private Sub GrootSchermToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub GrootSchermToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles GrootSchermToolStripMenuItem.Click
 
         BigForm.ShowDialog()
 
