@@ -89,7 +89,7 @@ Partial Class TimeReg
         '
         'NameSchemeTextBox
         '
-        Me.NameSchemeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DtSchemeBindingSource, "NameScheme", True))
+        Me.NameSchemeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DtSchemeBindingSource, "NameScheme", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.NameSchemeTextBox.Location = New System.Drawing.Point(25, 26)
         Me.NameSchemeTextBox.Name = "NameSchemeTextBox"
         Me.NameSchemeTextBox.Size = New System.Drawing.Size(322, 27)
@@ -184,7 +184,7 @@ Partial Class TimeReg
         '
         'HrSChemeNumericUpDown
         '
-        Me.HrSChemeNumericUpDown.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.DtSchemeBindingSource, "HrSCheme", True))
+        Me.HrSChemeNumericUpDown.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.DtSchemeBindingSource, "HrSCheme", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.HrSChemeNumericUpDown.Location = New System.Drawing.Point(69, 26)
         Me.HrSChemeNumericUpDown.Name = "HrSChemeNumericUpDown"
         Me.HrSChemeNumericUpDown.Size = New System.Drawing.Size(59, 27)
@@ -194,7 +194,7 @@ Partial Class TimeReg
         'SeSchemeNumericUpDown
         '
         Me.SeSchemeNumericUpDown.Cursor = System.Windows.Forms.Cursors.Default
-        Me.SeSchemeNumericUpDown.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.DtSchemeBindingSource, "SeScheme", True))
+        Me.SeSchemeNumericUpDown.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.DtSchemeBindingSource, "SeScheme", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.SeSchemeNumericUpDown.Location = New System.Drawing.Point(224, 26)
         Me.SeSchemeNumericUpDown.Name = "SeSchemeNumericUpDown"
         Me.SeSchemeNumericUpDown.Size = New System.Drawing.Size(59, 27)
@@ -203,7 +203,7 @@ Partial Class TimeReg
         '
         'MnSchemeNumericUpDown
         '
-        Me.MnSchemeNumericUpDown.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.DtSchemeBindingSource, "MnScheme", True))
+        Me.MnSchemeNumericUpDown.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.DtSchemeBindingSource, "MnScheme", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.MnSchemeNumericUpDown.Location = New System.Drawing.Point(146, 26)
         Me.MnSchemeNumericUpDown.Name = "MnSchemeNumericUpDown"
         Me.MnSchemeNumericUpDown.Size = New System.Drawing.Size(59, 27)
@@ -395,7 +395,7 @@ Partial Class TimeReg
         '
         'TsSoundTextBox
         '
-        Me.TsSoundTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DtSchemeBindingSource, "TsSound", True))
+        Me.TsSoundTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DtSchemeBindingSource, "TsSound", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.TsSoundTextBox.Location = New System.Drawing.Point(79, 30)
         Me.TsSoundTextBox.Name = "TsSoundTextBox"
         Me.TsSoundTextBox.Size = New System.Drawing.Size(198, 27)

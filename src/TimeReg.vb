@@ -50,7 +50,7 @@ Public Class TimeReg
             MnSchemeNumericUpDown.Value = ("0")
             SeSchemeNumericUpDown.Value = ("0")
             SetDefaults()
-        ElseIf ListSChemeSound.Text = "" Then
+        ElseIf TsSoundTextBox.Visible = False And ListSChemeSound.Text = "" Then
             MsgBox("Je hebt geen geldige alarmmelodie gekozen", MsgBoxStyle.Question)
         Else
             Name_Scheme.Text = "Naam schema: " + NameSchemeTextBox.Text

@@ -24,9 +24,9 @@ Public Class TimeSet
     Private Sub TsGebruiken_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TsGebruiken.Click
         ' The labels are bound to the current preset, so their text is what reaches the main
         ' window.
-        CountdownTimer.hr.Text = HrSChemeLabel1.Text
-        CountdownTimer.mn.Text = MnSchemeLabel1.Text
-        CountdownTimer.se.Text = SeSchemeLabel1.Text
+        CountdownTimer.hr.Value = Val(HrSChemeLabel1.Text)
+        CountdownTimer.mn.Value = Val(MnSchemeLabel1.Text)
+        CountdownTimer.se.Value = Val(SeSchemeLabel1.Text)
         CountdownTimer.NameScheme.Text = "Naam schema : " & NameSchemeLabel1.Text
         CountdownTimer.NameSound.Text = "Alarmmelodie : " & TsSoundLabel1.Text
         CountdownTimer.NameScheme.Visible = True
