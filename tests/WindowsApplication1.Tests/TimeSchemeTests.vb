@@ -144,7 +144,7 @@ Public Class TimeSchemeTests
                                            Assert.False(chooser.Visible)
                                        End Sub))
                 Assert.Equal({"Naam schema : Thee", "Alarmmelodie : piano"}, {Main.NameScheme.Text, Main.NameSound.Text})
-                Assert.Empty(MainWindowTests.SetTime(Main.hr.Value, Main.mn.Value, Main.se.Value))
+                Assert.Empty(MsgBoxTexts(AddressOf Main.set_b.PerformClick))
                 Assert.Equal("00:04:00", MainWindowTests.Shown())
                 Main.start_pause_continue_b.PerformClick()
                 While Main.counter.Enabled
