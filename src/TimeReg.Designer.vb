@@ -273,7 +273,6 @@ Partial Class TimeReg
         '
         'DtSchemeBindingNavigator
         '
-        Me.DtSchemeBindingNavigator.AddNewItem = Me.BindingNavigatorAddNewItem
         Me.DtSchemeBindingNavigator.BindingSource = Me.DtSchemeBindingSource
         Me.DtSchemeBindingNavigator.CountItem = Me.BindingNavigatorCountItem
         Me.DtSchemeBindingNavigator.DeleteItem = Nothing

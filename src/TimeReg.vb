@@ -96,6 +96,8 @@ Public Class TimeReg
     ''' A new row has no stored melody, so the list is shown instead.
     ''' </summary>
     Private Sub BindingNavigatorAddNewItem_Click(sender As Object, e As EventArgs) Handles BindingNavigatorAddNewItem.Click
+        DtSchemeBindingSource.AddNew()
+        DtSchemeBindingSource.MoveLast()
         ButChangeSound.Visible = False
         TsSoundTextBox.Visible = False
         ListSChemeSound.Visible = True

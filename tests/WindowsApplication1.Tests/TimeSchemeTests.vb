@@ -32,22 +32,23 @@ Public Class TimeSchemeTests
     <Fact>
     Public Sub NewPresetIsCheckedAndSavedWithAllItsFields()
         Run(Sub()
+                WritePresets(Eitjes)
                 Main.Show()
                 EditSchemes(Sub(reg)
                                 reg.BindingNavigatorAddNewItem.PerformClick()
                                 Assert.True(reg.ListSChemeSound.Visible)
                                 Assert.False(reg.TsSoundTextBox.Visible Or reg.opslaan_wr.Enabled)
-                                reg.NameSchemeTextBox.Text = "Eitjes"
-                                reg.SeSchemeNumericUpDown.Value = 3
-                                reg.ListSChemeSound.SelectedItem = "kerkklok"
+                                reg.NameSchemeTextBox.Text = "Thee"
+                                reg.MnSchemeNumericUpDown.Value = 4
+                                reg.ListSChemeSound.SelectedItem = "piano"
                                 Assert.Empty(MsgBoxTexts(AddressOf reg.Controleren_wr.PerformClick))
-                                Assert.Equal("Naam schema: Eitjes", reg.Name_Scheme.Text)
-                                Assert.Equal("Alarmmelodie: kerkklok", reg.Sound_Scheme.Text)
+                                Assert.Equal("Naam schema: Thee", reg.Name_Scheme.Text)
+                                Assert.Equal("Alarmmelodie: piano", reg.Sound_Scheme.Text)
                                 Assert.Equal({Saved}, MsgBoxTexts(AddressOf reg.opslaan_wr.PerformClick))
                                 Assert.Equal(1, MsgBoxTexts(AddressOf reg.Afsluiten_wr.PerformClick, DialogResult.Yes).Count)
                                 Assert.False(reg.Visible)
                             End Sub)
-                Assert.Equal({Eitjes}, Presets())
+                Assert.Equal({Eitjes, Thee}, Presets())
             End Sub)
     End Sub
 
