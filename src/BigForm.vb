@@ -3,6 +3,7 @@ Public Class BigForm
 
     Private Sub BigForm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Temp2 = CountdownTimer.temp
+        SetTime2()
         counter2.Enabled = True
     End Sub
     Private Sub SetTime2()
