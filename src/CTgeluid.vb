@@ -20,7 +20,7 @@ Public Class CTgeluid
     End Sub
 
 
-    Private Sub ListBox1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles SoundBox1.SelectedIndexChanged
+    Private Sub SoundBox1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles SoundBox1.SelectedIndexChanged
 
         name_music.Show()
         ' Stop any running preview and reset the caption so the button state fits the new choice.

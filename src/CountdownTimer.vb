@@ -275,14 +275,14 @@ Public Class CountdownTimer
     End Sub
 
     'This sub will run when opening the time registration screen.
-    Private Sub TijdschemakiezenToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles TijdschemabewerkenToolStripMenuItem.Click
+    Private Sub TijdschemabewerkenToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles TijdschemabewerkenToolStripMenuItem.Click
 
         TimeReg.ShowDialog()
 
     End Sub
 
     'This sub will run when opening the option to open a scheme that you setup.
-    Private Sub TijdschemakiezenToolStripMenuItem_Click_1(sender As Object, e As EventArgs) Handles TijdschemakiezenToolStripMenuItem.Click
+    Private Sub TijdschemakiezenToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles TijdschemakiezenToolStripMenuItem.Click
 
         TimeSet.ShowDialog()
 

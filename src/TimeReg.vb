@@ -127,7 +127,7 @@ Public Class TimeReg
             opslaan_wr.Enabled = True
         End If
     End Sub
-    Private Sub ListSChemeSound1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ListSChemeSound.SelectedIndexChanged
+    Private Sub ListSChemeSound_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ListSChemeSound.SelectedIndexChanged
         ScSound = ListSChemeSound.SelectedItem
     End Sub
 
@@ -173,7 +173,7 @@ Public Class TimeReg
         SetDefaults()
     End Sub
 
-    Private Sub Countdowntimer_closing(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
+    Private Sub TimeReg_closing(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
     End Sub
     ''' <summary>
     ''' Yes closes without saving, and any unsaved changes are lost.
