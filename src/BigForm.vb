@@ -1,5 +1,5 @@
 Public Class BigForm
-    Dim Temp2 As String
+    Dim Temp2 As Long
 
     Private Sub BigForm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Temp2 = CountdownTimer.temp
@@ -8,10 +8,10 @@ Public Class BigForm
     End Sub
     Private Sub SetTime2()
 
-        ' Temp2 holds whole seconds as text, e.g. 3725 gives 1, 2 and 5, shown as 01:02:05.
-        BigLab_hr.Text = ((Temp2) \ 3600)
-        Biglab_mn.Text = ((Temp2) Mod 3600) \ 60
-        Biglab_se.Text = ((Temp2) Mod 3600) Mod 60
+        ' Temp2 holds whole seconds, e.g. 3725 gives 1, 2 and 5, shown as 01:02:05.
+        BigLab_hr.Text = Temp2 \ 3600
+        Biglab_mn.Text = (Temp2 Mod 3600) \ 60
+        Biglab_se.Text = (Temp2 Mod 3600) Mod 60
 
         ' Pads single digits only; 100 hours or more shows three digits.
         If BigLab_hr.Text.Length = 1 Then

@@ -112,13 +112,13 @@ Public Class CountdownTimer
     Private Sub set_b_Click(sender As Object, e As EventArgs) Handles set_b.Click
 
         'When an invalid time as been selected or no time at all
-        If (Convert.ToDouble(hr.Value) = "0" And Convert.ToDouble(mn.Value) = "0" And Convert.ToDouble(se.Value) = "0") OrElse Convert.ToDouble(hr.Value) > "60" Or Convert.ToDouble(mn.Value) > "60" Or Convert.ToDouble(se.Value) > "60" Then
+        If (hr.Value = 0 And mn.Value = 0 And se.Value = 0) OrElse hr.Value > 60 Or mn.Value > 60 Or se.Value > 60 Then
             ' A total of zero or any field above 60 is rejected, and all three fields are set back
             ' to 0.
             MsgBox("U heeft geen geldige tijd ingevuld")
-            hr.Value = "0"
-            mn.Value = "0"
-            se.Value = "0"
+            hr.Value = 0
+            mn.Value = 0
+            se.Value = 0
             'When the time has been entered correctly
         Else
             ' Total length in seconds, for example 1 h 2 min 3 s gives 3600 + 120 + 3 = 3723.

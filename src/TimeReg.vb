@@ -43,12 +43,12 @@ Public Class TimeReg
     Private Sub Controleren_wr_Click(sender As Object, e As EventArgs) Handles Controleren_wr.Click
         If NameSchemeTextBox.Text = "" Then
             MsgBox("Je hebt geen naam ingevuld", MsgBoxStyle.Question)
-        ElseIf (Convert.ToDouble(HrSChemeNumericUpDown.Value) = ("0") And Convert.ToDouble(MnSchemeNumericUpDown.Value) = ("0") And Convert.ToDouble(SeSchemeNumericUpDown.Value) = ("0")) _
-        Or Convert.ToDouble(HrSChemeNumericUpDown.Value) > ("60") Or Convert.ToDouble(MnSchemeNumericUpDown.Value) > ("60") Or Convert.ToDouble(SeSchemeNumericUpDown.Value) > ("60") Then
+        ElseIf (HrSChemeNumericUpDown.Value = 0 And MnSchemeNumericUpDown.Value = 0 And SeSchemeNumericUpDown.Value = 0) _
+        Or HrSChemeNumericUpDown.Value > 60 Or MnSchemeNumericUpDown.Value > 60 Or SeSchemeNumericUpDown.Value > 60 Then
             MsgBox("Je hebt geen geldige tijd ingevuld", MsgBoxStyle.Question)
-            HrSChemeNumericUpDown.Value = ("0")
-            MnSchemeNumericUpDown.Value = ("0")
-            SeSchemeNumericUpDown.Value = ("0")
+            HrSChemeNumericUpDown.Value = 0
+            MnSchemeNumericUpDown.Value = 0
+            SeSchemeNumericUpDown.Value = 0
             SetDefaults()
         ElseIf TsSoundTextBox.Visible = False And ListSChemeSound.Text = "" Then
             MsgBox("Je hebt geen geldige alarmmelodie gekozen", MsgBoxStyle.Question)
@@ -106,9 +106,9 @@ Public Class TimeReg
 
     Private Sub annuleren_wr_Click(sender As Object, e As EventArgs)
         NameSchemeTextBox.Text = ""
-        HrSChemeNumericUpDown.Value = ("0")
-        MnSchemeNumericUpDown.Value = ("0")
-        SeSchemeNumericUpDown.Value = ("0")
+        HrSChemeNumericUpDown.Value = 0
+        MnSchemeNumericUpDown.Value = 0
+        SeSchemeNumericUpDown.Value = 0
         SetDefaults()
     End Sub
 
